@@ -35,7 +35,7 @@ Public Class CW
     ''' Also run by the Escape key in the CHMOD box. It leaves every box unchecked, empties the text
     ''' and clears any error.
     ''' </summary>
-    Private Sub Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.Click
+    Private Sub Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.Click, ResetPageToolStripMenuItem.Click
         R0.Checked = False
         W0.Checked = False
         E0.Checked = False
