@@ -138,9 +138,10 @@ Public Class CW
     End Sub
 
     Private Sub toACL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toACL.Click
-        ' Empty or short input is rejected here, before any character is read. MaxLength 3 keeps
-        ' input from going longer.
-        If CHMODbox.TextLength <> 3 Then
+        ' Empty or short input, or any character that is not a digit (a paste gets past the key
+        ' filter), is rejected here, before any character is read. MaxLength 3 keeps input from
+        ' going longer.
+        If CHMODbox.TextLength <> 3 Or Not CHMODbox.Text Like "[0-9][0-9][0-9]" Then
             'Enforce three-digit CHMOD values
             ErrorProvider.SetError(CHMODbox, "Please enter a 3-digit number!")
             Beep()

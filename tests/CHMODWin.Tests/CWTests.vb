@@ -50,6 +50,7 @@ Public Class CWTests
     Public Sub BadValuesLeaveTheBoxesAndAGoodValueClearsTheError()
         Using form As CW = ShownCW()
             For Each bad As String() In {New String() {"75", "Please enter a 3-digit number!"},
+                                         New String() {"abc", "Please enter a 3-digit number!"},
                                          New String() {"758", "CHMOD values only contain the digits 0-7!"}}
                 form.CHMODbox.Text = "754"
                 form.toACL.PerformClick()
