@@ -7,7 +7,7 @@ Public Class CW
 
     Dim Owners As Integer
     Dim Groups As Integer
-    Dim EveRy1 As Integer
+    Dim Everyone As Integer
 
     Dim o As String
     Dim u As String
@@ -153,9 +153,9 @@ Public Class CW
             Owners = CInt(Microsoft.VisualBasic.Left(CHMOD, 1))
             ' Mid is 1-based, so position 2 is the middle digit and position 3 the last.
             Groups = CInt(Mid(CHMOD, 2, 1))
-            EveRy1 = CInt(Mid(CHMOD, 3, 1))
+            Everyone = CInt(Mid(CHMOD, 3, 1))
             'The following code checks to see whether the numbers are equal to or lower than 7.
-            If Owners > 7 Or Groups > 7 Or EveRy1 > 7 And CHMODbox.TextLength = 3 Then
+            If Owners > 7 Or Groups > 7 Or Everyone > 7 And CHMODbox.TextLength = 3 Then
                 ErrorProvider.SetError(CHMODbox, "CHMOD values only contain the digits 0-7!")
                 Beep()
                 CHMODbox.SelectAll()
@@ -256,42 +256,42 @@ Public Class CW
                     W1.Checked = True
                     E1.Checked = True
                 End If
-                If EveRy1 = 0 Then
+                If Everyone = 0 Then
                     R2.Checked = False
                     W2.Checked = False
                     E2.Checked = False
                 End If
-                If EveRy1 = 1 Then
+                If Everyone = 1 Then
                     R2.Checked = False
                     W2.Checked = False
                     E2.Checked = True
                 End If
-                If EveRy1 = 2 Then
+                If Everyone = 2 Then
                     R2.Checked = False
                     W2.Checked = True
                     E2.Checked = False
                 End If
-                If EveRy1 = 3 Then
+                If Everyone = 3 Then
                     R2.Checked = False
                     W2.Checked = True
                     E2.Checked = True
                 End If
-                If EveRy1 = 4 Then
+                If Everyone = 4 Then
                     R2.Checked = True
                     W2.Checked = False
                     E2.Checked = False
                 End If
-                If EveRy1 = 5 Then
+                If Everyone = 5 Then
                     R2.Checked = True
                     W2.Checked = False
                     E2.Checked = True
                 End If
-                If EveRy1 = 6 Then
+                If Everyone = 6 Then
                     R2.Checked = True
                     W2.Checked = True
                     E2.Checked = False
                 End If
-                If EveRy1 = 7 Then
+                If Everyone = 7 Then
                     R2.Checked = True
                     W2.Checked = True
                     E2.Checked = True
