@@ -9,12 +9,6 @@ Public Class CW
     Dim Groups As Integer
     Dim Everyone As Integer
 
-    Dim o As String
-    Dim u As String
-    Dim g As String
-
-    Dim whole As String
-
     Dim ReadOwner As Integer
     Dim WriteOwner As Integer
     Dim ExecOwner As Integer
@@ -108,18 +102,10 @@ Public Class CW
         WinLocal = (ReadLocal + WriteLocal + ExecLocal)
         WinRemote = (ReadRemote + WriteRemote + ExecRemote)
 
-        'Pass the values to the numeric CHMOD values in "o", "u", and "g".
-        o = WinOwner
         ' The sums are joined as text, not added. For example, owner 7, local 5 and remote 5 give
         ' "755".
-        u = WinLocal
-        g = WinRemote
-
-        'Moving the values from o, u, and g to the variable whole.
-        whole = o & u & g
-
         'Make it one big happy number :).
-        CHMODbox.Text = whole
+        CHMODbox.Text = WinOwner & WinLocal & WinRemote
         ' Selecting the text lets the next keystroke replace it. Otherwise MaxLength 3 would block
         ' typing into a full box.
         CHMODbox.SelectAll()
